@@ -8,14 +8,15 @@ Public Class frmMain
     Private Sub DTPicker1_ValueChanged(sender As Object, e As EventArgs) Handles DTPicker1.ValueChanged
         Dim StarDateFrom As New DateTime(2001, 1, 1)
         Dim myDaysStr = ""
-        myDaysStr = DTPicker1.Value.Subtract(StarDateFrom).ToString
+        myDaysStr = DTPicker1.Value.Date.Subtract(StarDateFrom).ToString
         Try
-            ' TimeSpan text reads "d.hh:mm:ss", so the part before the first dot is whole days.
-            ' For example, "2.12:00:00" gives 2 + 730486 = 730488. With no whole days there is no
-            ' such prefix, the number conversion throws and the fallback is shown.
+            ' The span between the picked date and StarDateFrom is whole calendar days, so its text
+            ' reads "d.00:00:00" and the part before the first dot is the days, negative before
+            ' the epoch. For example, "2.00:00:00" gives 2 + 730486 = 730488. On the epoch day the
+            ' text has no such prefix, the number conversion throws and the epoch's number is shown.
             txt_JulianNumber.Text = Strings.Left(myDaysStr, InStr(myDaysStr, ".") - 1) + 730486
         Catch
-            txt_JulianNumber.Text = "730485"
+            txt_JulianNumber.Text = "730486"
         End Try
 
 
