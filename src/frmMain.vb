@@ -7,8 +7,7 @@ Public Class frmMain
 
     Private Sub DTPicker1_ValueChanged(sender As Object, e As EventArgs) Handles DTPicker1.ValueChanged
         Dim StarDateFrom As New DateTime(2001, 1, 1)
-        Dim myDaysStr = ""
-        myDaysStr = DTPicker1.Value.Date.Subtract(StarDateFrom).ToString
+        Dim myDaysStr = DTPicker1.Value.Date.Subtract(StarDateFrom).ToString
         Try
             ' The span between the picked date and StarDateFrom is whole calendar days, so its text
             ' reads "d.00:00:00" and the part before the first dot is the days, negative before
